@@ -46,6 +46,8 @@ Partial Public Class Form1
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
 
     ''' <summary>
+    ''' Pairs with Button19. PictureBox5/13 and CheckBox13/19 track the lock state and must be
+    ''' flipped together in both handlers.
     ''' Turns locking the workstation off for the current user. The UI lines come after SetValue, so
     ''' if the write throws, the empty Catch skips them and the display keeps its previous state.
     ''' </summary>
@@ -60,7 +62,11 @@ Partial Public Class Form1
                                                        RegistryKeyPermissionCheck.ReadWriteSubTree)
             End If
             ' DWord 1 switches the policy on; Button19 writes 0 to the same value to undo it.
+            ' The policy values are DWORDs: 1 blocks the feature and 0 allows it. The matching
+            ' enable handler writes 0 rather than deleting the value.
             RK.SetValue("DisableLockWorkstation", 1, RegistryValueKind.DWord)
+            ' Indicators are updated only after SetValue succeeds. If it throws, the Catch leaves
+            ' the UI as it was.
             ' PictureBox5/PictureBox13 and CheckBox13/CheckBox19 form the pair for this
             ' restriction; Button19 sets them the other way round.
             PictureBox5.Visible = True
@@ -78,6 +84,8 @@ Partial Public Class Form1
         Try
             Dim RK As RegistryKey
             Dim RK2 As RegistryKey
+            ' Opening HKLM for writing without elevation throws, and the silent Catch then skips
+            ' every step below.
             RK = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems", True)
             If (RK Is Nothing) Then
                 RK = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems",
@@ -102,6 +110,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Removes logoff for the current user; Button28 writes 0 to undo it.
+    ''' NoLogoff lives under the Explorer policies key, not under System.
     ''' </summary>
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
         Try
@@ -152,6 +161,9 @@ Partial Public Class Form1
     ''' Registry key names are case-insensitive, so "Policies\System" here and "policies\system"
     ''' elsewhere name the same key.
     ''' </summary>
+    ''' <summary>
+    ''' Pairs with Button23. PictureBox9/17 and CheckBox17/23 show the Task Manager state.
+    ''' </summary>
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
         Try
             Dim RK As RegistryKey
@@ -172,6 +184,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Blocks shutdown by writing two values, shutdownwithoutlogon and NoClose. Button30 writes 0
+    ''' NoClose removes the shutdown commands from the Start menu.
     ''' to both.
     ''' </summary>
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
@@ -200,6 +213,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Imports a .reg file that turns the restrictions back on, then marks every pair as enabled.
+    ''' Mirror of Button17. It imports the enabling .reg file and flips every indicator pair the
+    ''' other way.
     ''' </summary>
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         Try
@@ -251,6 +266,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes 0 to restore locking; this mirrors Button25.
+    ''' It must keep the same key path and value name, or lock and unlock will diverge.
     ''' </summary>
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         Try
@@ -382,6 +398,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Both values live in HKLM, so the writes need administrator rights. Without them the write
     ''' throws, the empty Catch swallows the error, and the user gets no message.
+    ''' Windows applies the EnableLUA change only after a restart.
     ''' </summary>
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Try
@@ -392,6 +409,8 @@ Partial Public Class Form1
                 RK = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System",
                                                         RegistryKeyPermissionCheck.ReadWriteSubTree)
             End If
+            ' For administrators, ConsentPromptBehaviorAdmin 1 asks for credentials on the secure
+            ' desktop.
             RK.SetValue("ConsentPromptBehaviorAdmin", 1, RegistryValueKind.DWord)
             ' Opens the same key a second time and gets its own handle for the EnableLUA write.
             RK2 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", True)
@@ -415,6 +434,8 @@ Partial Public Class Form1
                 RK = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System",
                                                         RegistryKeyPermissionCheck.ReadWriteSubTree)
             End If
+            ' Value 0 elevates administrators without any prompt. Button13's restart then gives no
+            ' chance to pick another account.
             RK.SetValue("ConsentPromptBehaviorAdmin", 0, RegistryValueKind.DWord)
         Catch ex As Exception
         End Try

@@ -40,19 +40,16 @@ Partial Public Class Form1
         Panel1.BringToFront()
         TabControl1.Visible = False
 
+        ' This persists My.Settings so that the Reload in Form1_Load sees the same values on the
+        ' next start.
         ' Persists the settings so that the checkbox states are restored by the next Form1_Load.
         My.Settings.Save()
 
     End Sub
 
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Alt Then
-            e.Handled = True
-        End If
-    End Sub
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        'Check current Windows user
         ' This must run before anything reads Thread.CurrentPrincipal, so that it is a
         ' WindowsPrincipal rather than an unauthenticated generic one.
         AppDomain.CurrentDomain.SetPrincipalPolicy(PrincipalPolicy.WindowsPrincipal)
@@ -79,6 +76,7 @@ Partial Public Class Form1
 
         For Each mo As Management.ManagementObject In query.Get()
 
+            ' If several objects are returned, the last non-null value wins.
             ' Win32_ComputerSystem reports Workgroup only when the machine is not in a domain.
             ' When it is Nothing, TextBox8 keeps its previous text.
             If Not (mo("Workgroup") Is Nothing) Then
@@ -215,53 +213,8 @@ Partial Public Class Form1
 
     End Sub
 
-    Private ReadOnly Property AdminGroupName() As [String]
-        Get
-            ' The name is looked up once and cached in the backing field. A failed lookup caches
-            ' the fallback too, so its message box appears at most once per run.
-            If _adminGroupName Is Nothing Then
-                Try
-                    Dim context As PrincipalContext = New PrincipalContext(ContextType.Machine)
-                    ' S-1-5-32-544 is the well-known SID of the built-in Administrators group.
-                    ' Looking it up by SID gives the name Windows uses on this machine, which
-                    ' differs on localized systems.
-                    Dim group As GroupPrincipal = GroupPrincipal.FindByIdentity(context, IdentityType.Sid, "S-1-5-32-544")
-                    _adminGroupName = group.Name
-
-                Catch ex As Exception
-                    MsgBox("Failed to get name of the administrators group: using default")
-                    _adminGroupName = "Administrators"
-                End Try
-            End If
-            Return _adminGroupName
-        End Get
-    End Property
-
-    Private ReadOnly Property UserGroupName() As [String]
-        Get
-            If _userGroupName Is Nothing Then
-                Try
-                    Dim context As PrincipalContext = New PrincipalContext(ContextType.Machine)
-                    ' S-1-5-32-545 is the well-known SID of the built-in Users group. The same
-                    ' caching and fallback rules apply as for the administrators name.
-                    Dim group As GroupPrincipal = GroupPrincipal.FindByIdentity(context, IdentityType.Sid, "S-1-5-32-545")
-                    _userGroupName = group.Name
-                Catch ex As Exception
-                    MsgBox("Failed to get name of the users group: using default")
-                    _userGroupName = "Users"
-                End Try
-            End If
-            Return _userGroupName
-        End Get
-    End Property
-
-    Public ReadOnly Property ErrorMessage() As String
-        Get
-            Return aErrMsg
-        End Get
-    End Property
-
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'Create new Kiosk User account in Windows
         Dim result As Integer = MessageBox.Show("Click Yes to create your new Windows user account -> " & TextBox1.Text, "Creating a new Zalsarix Windows Kiosk user", MessageBoxButtons.YesNo)
         If result = DialogResult.No Then
             MessageBox.Show("Zalsarix Kiosk user account not created")
@@ -273,10 +226,14 @@ Partial Public Class Form1
 
             Try
 
+                ' The WinNT provider addresses the local machine's account database, so this only
+                ' manages local accounts.
                 Dim machine As New DirectoryServices.DirectoryEntry("WinNT://" & Environment.MachineName & ",computer")
                 ' Children.Add only builds the entry in memory. The account does not exist until
                 ' CommitChanges below.
                 Dim User As DirectoryServices.DirectoryEntry = machine.Children.Add(strTXT, "User")
+                ' The password is set before CommitChanges, so the account is created with its
+                ' password in one commit.
                 User.Invoke("SetPassword", Pass)
                 User.Invoke("Put", "Description", "Zalsarix Account")
                 User.CommitChanges()
@@ -291,6 +248,7 @@ Partial Public Class Form1
                 ' The new account is put in both the administrators group and the users group.
                 ' Button3 later removes only the administrators membership, so the account remains
                 ' a standard user.
+                'Add User to Users group in Windows
                 Group = machine.Children.Find(UserGroupName, "group")
                 If Group.Name <> "" Then
                     Group.Invoke("Add", User.Path.ToString())
@@ -310,51 +268,8 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-
-        Dim result As Integer = MessageBox.Show("Do you want to change the Kiosk User account to Administrator? -> " & TextBox1.Text, "Changing Kiosk User to Administrator", MessageBoxButtons.YesNo)
-        If result = DialogResult.No Then
-        ElseIf result = DialogResult.Yes Then
-            Dim strTXT As String
-            Dim Pass As String
-
-            strTXT = TextBox1.Text
-            Pass = TextBox2.Text
-
-            Try
-
-                Dim machine As New DirectoryServices.DirectoryEntry("WinNT://" & Environment.MachineName & ",computer")
-
-                ' Find needs the account to exist already. An unknown name raises an exception and
-                ' skips every step below.
-                Dim User As DirectoryServices.DirectoryEntry = machine.Children.Find(strTXT, "User")
-
-                ' The password is reset to TextBox2's text on every change of role, so that box
-                ' must hold the intended password.
-                User.Invoke("SetPassword", Pass)
-
-                User.Invoke("Put", "Description", "Zalsarix Account")
-
-                User.CommitChanges()
-
-                Dim Group As DirectoryServices.DirectoryEntry = machine.Children.Find(AdminGroupName, "group")
-
-                If Group.Name <> "" Then
-                    Group.Invoke("Add", User.Path.ToString())
-                End If
-
-                Console.WriteLine("Zalsarix Account " & TextBox1.Text + " Changed to Administrator.")
-
-            Catch Ex As Exception
-                Console.WriteLine(Ex.Message)
-                MsgBox("Zalsarix Account: " & TextBox1.Text & " - Changed to Administrator.")
-            End Try
-
-
-        End If
-    End Sub
-
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        'Change user to Standard in Windows
 
         Dim result As Integer = MessageBox.Show("Do you want to change the Kiosk User account to Standard User? -> " & TextBox1.Text, "Changing Kiosk User to Standard User Account", MessageBoxButtons.YesNo)
         If result = DialogResult.No Then
@@ -369,6 +284,7 @@ Partial Public Class Form1
             strTXT = TextBox1.Text
             passwd = TextBox2.Text
             Admin = TextBox4.Text
+            ' The lookup below uses the AdminGroupName property and not TextBox4.
             remove = False
             Try
 
@@ -385,6 +301,7 @@ Partial Public Class Form1
                 User.CommitChanges()
 
                 Dim Group As DirectoryServices.DirectoryEntry = Nothing
+                'Remove from Administrators group
                 Group = machine.Children.Find(AdminGroupName, "group")
 
                 If Group.Name IsNot Nothing Then

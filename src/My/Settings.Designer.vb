@@ -259,6 +259,42 @@ Namespace My
                 Me("ZalsarixDesktopLock") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSetting(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property OSKYES() As Boolean
+            Get
+                Return CType(Me("OSKYES"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("OSKYES") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSetting(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Enable Zalsarix Standard Auto Start")> _
+        Public Property ZalsarixStandardButtonConfig() As String
+            Get
+                Return CType(Me("ZalsarixStandardButtonConfig"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ZalsarixStandardButtonConfig") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSetting(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Enable Zalsarix Desktop Lock Auto Start")> _
+        Public Property ZalsarixDesktopLockButtonConfig() As String
+            Get
+                Return CType(Me("ZalsarixDesktopLockButtonConfig"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ZalsarixDesktopLockButtonConfig") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

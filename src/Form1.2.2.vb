@@ -112,6 +112,25 @@ Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.Event
     End Try
 End Sub
 
+Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Try
+        ' The same caption toggle as Button6, for the Zalsarix Desktop Lock program in TextBox6.
+        If Button5.Text = "Disable Zalsarix Desktop Lock Auto Start" Then
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue("ZalsarixDesktopLock")
+            Button5.Text = "Enable Zalsarix Desktop Lock Auto Start"
+            MessageBox.Show("Zalsarix Desktop Lock Autostart  disabled. (Applies to current Windows user!)", "Zalsarix Desktop Lock Autostart", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ElseIf Button5.Text = "Enable Zalsarix Desktop Lock Auto Start" Then
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue("ZalsarixDesktopLock", TextBox6.Text)
+            Button5.Text = "Disable Zalsarix Desktop Lock Auto Start"
+            MessageBox.Show("Zalsarix Desktop Lock is now configured for Autostart. (Applies to current Windows user!)", "Zalsarix Desktop Lock Autostart", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+
+    Catch ex As Exception
+        MsgBox("Access denied. Please run with Admin rights")
+
+    End Try
+End Sub
+
 
     ''' <summary>
     ''' Copies the text one character at a time. An empty string gives an empty SecureString, and

@@ -566,6 +566,35 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>
+    ''' As Button35 does for Zalsarix Standard, imports the Desktop Lock shell .reg file under the
+    ''' Kiosk user's account, with the Desktop Lock program's folder (TextBox6) as working folder.
+    ''' </summary>
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Try
+            Dim MsgBoxVariable As Integer
+            MsgBoxVariable = MessageBox.Show("Do you want enable Zalsarix Desktop Lock Shell Mode", "Zalsarix Desktop Lock Shell Mode?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
+            If MsgBoxVariable = vbYes Then
+                Dim ps As New ProcessStartInfo()
+                ps.FileName = "regedit"
+                ps.Arguments = "/S  \Windows\ZalsarixDesktopLockShellUSER.reg"
+                ps.WorkingDirectory = IO.Path.GetDirectoryName(TextBox6.Text)
+                ps.UseShellExecute = False
+                ps.UserName = TextBox1.Text
+                ps.Password = ConvertToSecureString(TextBox2.Text)
+                ps.Domain = TextBox7.Text
+                Try
+                    System.Diagnostics.Process.Start(ps)
+                    MsgBox("Windows User Account Shell mode activated.")
+                Catch Err1 As System.ComponentModel.Win32Exception
+                    Console.WriteLine(Err1.Message)
+                    MsgBox("Access Denied.")
+                End Try
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs)
     End Sub
     ''' <summary>

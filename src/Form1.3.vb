@@ -323,5 +323,22 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The keyboard button of every tab opens Windows' on-screen keyboard (osk) when "Use Windows
+    ''' OSK" is ticked, else the keyboard program whose path is in TextBox18.
+    ''' </summary>
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click, Button11.Click, Button12.Click, Button36.Click, Button38.Click
+        Dim keyboard As String = If(WindowsOSK.Checked, "osk", TextBox18.Text)
+        Try
+            Process.Start(keyboard)
+        Catch ex As Exception
+            MsgBox("The on-screen keyboard could not be started: " & keyboard)
+        End Try
+    End Sub
+
+    Private Sub WindowsOSK_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsOSK.CheckedChanged
+        My.Settings.OSKYES = WindowsOSK.Checked
+    End Sub
+
 
 End Class

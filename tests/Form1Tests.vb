@@ -56,10 +56,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub DefaultSettingsComeBackAfterTheFirstClose()
+        For Each stored In Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories)
+            If File.ReadAllText(stored).Contains("DrariLix.My.MySettings") Then File.Delete(stored)
+        Next
+        ShowForm1().Close()
+        Dim form = LoggedInForm1()
+        Assert.Equal("C:\Program Files\ChromeKiosk\ChromeKiosk.exe", Find(Of TextBox)(form, "TextBox5").Text)
+        Assert.Equal("Enable Zalsarix Standard Auto Start", Find(Of Button)(form, "Button6").Text)
+        Assert.Equal("Enable Zalsarix Desktop Lock Auto Start", Find(Of Button)(form, "Button5").Text)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub KioskAccountIsCreatedMadeAdministratorOrStandardAndDeleted()
         Dim form = LoggedInForm1()
         Find(Of TextBox)(form, "TextBox1").Text = "KioskTest"
         Find(Of TextBox)(form, "TextBox2").Text = "secret"
+        Click(form, "Button4", DialogResult.Yes)
 
         Assert.Single(Click(form, "Button1", DialogResult.Yes))
         Assert.Contains("KioskTest", Members("Administrators"))

@@ -490,7 +490,7 @@ Partial Public Class Form1
     Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
         Try
             Dim MsgBoxVariable As Integer
-            MsgBoxVariable = MessageBox.Show("Do you want to log off the Kiosk user?", "Log off Kiosk user", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
+            MsgBoxVariable = MessageBox.Show("Do you want to restart the PC?", "Restart the PC?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
             If MsgBoxVariable = vbCancel Then
                 Exit Sub
             ElseIf MsgBoxVariable = vbNo Then

@@ -35,16 +35,15 @@ Public Class WindowsProgramsTests
     End Sub
 
     <Fact>
-    Public Sub DisableShellModeRemovesTheShell()
-        Const Winlogon As String = "Software\Microsoft\Windows NT\CurrentVersion\Winlogon"
-        Using key = Registry.CurrentUser.CreateSubKey(Winlogon)
-            key.SetValue("Shell", "/opt/zalsarix/standard")
-            key.Flush()
-        End Using
-        ReloadRegistry()
+    Public Sub DesktopLockShellModeSetsTheShellAndDisableShellModeRemovesIt()
+        Const Shell As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows NT\CurrentVersion\Winlogon\Shell"
         Dim form = LoggedInForm1()
+        ReloadRegistry()
+        Assert.Equal("Windows User Account Shell mode activated.", Click(form, "Button7", DialogResult.Yes).Last())
+        Assert.True(WaitFor(Function() "C:\Program Files\Zalsarix Desktop Lock\Zalsarix Desktop Lock.exe".Equals(Stored(Shell))))
+
         Assert.Equal("Windows User Account Shell mode removed.", Click(form, "Button37").Single())
-        Assert.True(WaitFor(Function() Stored("HKEY_CURRENT_USER\" & Winlogon & "\Shell") Is Nothing))
+        Assert.True(WaitFor(Function() Stored(Shell) Is Nothing))
         form.Close()
     End Sub
 
@@ -58,6 +57,15 @@ Public Class WindowsProgramsTests
 
         Click(form, "Button32", DialogResult.Yes)
         Assert.True(WaitFor(Function() ProgramsLog() = before & "Shutdown /s" & Environment.NewLine))
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RestartAsksToRestartAndStartsShutdownWithR()
+        Dim form = LoggedInForm1()
+        Dim before As String = ProgramsLog()
+        Assert.Equal("Do you want to restart the PC?", Click(form, "Button34", DialogResult.Yes).Single())
+        Assert.True(WaitFor(Function() ProgramsLog() = before & "Shutdown /r" & Environment.NewLine))
         form.Close()
     End Sub
 

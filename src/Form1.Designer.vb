@@ -606,7 +606,7 @@ Partial Class Form1
         Me.Button14.Size = New System.Drawing.Size(145, 45)
         Me.Button14.TabIndex = 77
         Me.Button14.TabStop = false
-        Me.Button14.Text = "Disable UAC Prompt"
+        Me.Button14.Text = "Enable UAC Prompt"
         Me.Button14.UseVisualStyleBackColor = false
         '
         'Button13
@@ -688,7 +688,7 @@ Partial Class Form1
         Me.Button15.Size = New System.Drawing.Size(145, 45)
         Me.Button15.TabIndex = 78
         Me.Button15.TabStop = false
-        Me.Button15.Text = "Enable UAC Prompt"
+        Me.Button15.Text = "Disable UAC Prompt"
         Me.Button15.UseVisualStyleBackColor = false
         '
         'Button32

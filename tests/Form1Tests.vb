@@ -118,11 +118,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub UacPromptIsTurnedOffAndOn()
         Dim form = LoggedInForm1()
-        Click(form, "Button15")
-        Assert.Equal(0, RegistryValue(MachinePolicies & "ConsentPromptBehaviorAdmin"))
-        Click(form, "Button14")
+        Dim captioned = Function(caption As String) Find(Of TabPage)(form, "TabPage5").Controls.OfType(Of Button)().Single(Function(b) b.Text = caption).Name
+        Click(form, captioned("Enable UAC Prompt"))
         Assert.Equal(1, RegistryValue(MachinePolicies & "ConsentPromptBehaviorAdmin"))
         Assert.Equal(1, RegistryValue(MachinePolicies & "EnableLUA"))
+        Click(form, captioned("Disable UAC Prompt"))
+        Assert.Equal(0, RegistryValue(MachinePolicies & "ConsentPromptBehaviorAdmin"))
         form.Close()
     End Sub
 

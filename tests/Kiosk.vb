@@ -9,7 +9,8 @@ Public Module Kiosk
     Public ReadOnly StandIns As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "WindowsStandIns")
 
     ''' <summary>As stubs/start: stubs/path first on PATH, this folder as the drive that holds
-    ''' Windows\, and the registry keys that every Windows has.</summary>
+    ''' Windows\, the registry keys that every Windows has, and the two Zalsarix programs'
+    ''' installation folders under the current folder.</summary>
     Private Sub Prepare()
         If prepared Then Return
         prepared = True
@@ -21,6 +22,8 @@ Public Module Kiosk
         Environment.SetEnvironmentVariable("PATH", Path.Combine(stubs, "path") & ":" & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("SystemDrive", AppDomain.CurrentDomain.BaseDirectory)
         Environment.SetEnvironmentVariable("MONO_IOMAP", "all")
+        Directory.CreateDirectory("C:/Program Files/ChromeKiosk")
+        Directory.CreateDirectory("C:/Program Files/Zalsarix Desktop Lock")
         Process.Start("regedit", "/S " & Path.Combine(stubs, "WindowsDefaults.reg")).WaitForExit()
         ReloadRegistry()
     End Sub

@@ -35,10 +35,12 @@ Public Class WindowsProgramsTests
     End Sub
 
     <Fact>
-    Public Sub DesktopLockShellModeSetsTheShellAndDisableShellModeRemovesIt()
+    Public Sub EachShellModeSetsItsShellAndDisableShellModeRemovesIt()
         Const Shell As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows NT\CurrentVersion\Winlogon\Shell"
         Dim form = LoggedInForm1()
         ReloadRegistry()
+        Assert.Equal("Windows User Account Shell mode activated.", Click(form, "Button35", DialogResult.Yes).Last())
+        Assert.True(WaitFor(Function() "C:\Program Files\ChromeKiosk\ChromeKiosk.exe".Equals(Stored(Shell))))
         Assert.Equal("Windows User Account Shell mode activated.", Click(form, "Button7", DialogResult.Yes).Last())
         Assert.True(WaitFor(Function() "C:\Program Files\Zalsarix Desktop Lock\Zalsarix Desktop Lock.exe".Equals(Stored(Shell))))
 

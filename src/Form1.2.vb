@@ -88,15 +88,15 @@ Partial Public Class Form1
             ' every step below.
             RK = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems", True)
             If (RK Is Nothing) Then
-                RK = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems",
-                                                       RegistryKeyPermissionCheck.ReadWriteSubTree)
+                RK = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems",
+                                                        RegistryKeyPermissionCheck.ReadWriteSubTree)
             End If
             RK.SetValue("HideFastUserSwitching", 1, RegistryValueKind.DWord)
 
             RK2 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\system", True)
             If (RK2 Is Nothing) Then
-                RK2 = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\system",
-                                                        RegistryKeyPermissionCheck.ReadWriteSubTree)
+                RK2 = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\system",
+                                                         RegistryKeyPermissionCheck.ReadWriteSubTree)
             End If
             RK2.SetValue("HideFastUserSwitching", 1, RegistryValueKind.DWord)
             ' The pair for this restriction is PictureBox6/PictureBox14 and CheckBox14/CheckBox20.
@@ -291,15 +291,15 @@ Partial Public Class Form1
             Dim RK2 As RegistryKey
             RK = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems", True)
             If (RK Is Nothing) Then
-                RK = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems",
-                                                       RegistryKeyPermissionCheck.ReadWriteSubTree)
+                RK = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\systems",
+                                                        RegistryKeyPermissionCheck.ReadWriteSubTree)
             End If
             RK.SetValue("HideFastUserSwitching", 0, RegistryValueKind.DWord)
 
             RK2 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\system", True)
             If (RK2 Is Nothing) Then
-                RK2 = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\system",
-                                                        RegistryKeyPermissionCheck.ReadWriteSubTree)
+                RK2 = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\policies\system",
+                                                         RegistryKeyPermissionCheck.ReadWriteSubTree)
             End If
             RK2.SetValue("HideFastUserSwitching", 0, RegistryValueKind.DWord)
             PictureBox14.Visible = True

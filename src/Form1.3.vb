@@ -257,12 +257,12 @@ Partial Public Class Form1
                 If Group.Name <> "" Then
                     Group.Invoke("Add", User.Path.ToString())
                 End If
+                MsgBox("Zalsarix Account: " & TextBox1.Text & " - Created Successfully")
 
             Catch Ex As Exception
                 ' Any failure in the steps above lands here. Steps that succeeded before the
                 ' failure, such as creating the account, are not undone.
                 Console.WriteLine(Ex.Message)
-                MsgBox("Zalsarix Account: " & TextBox1.Text & " - Created Successfully")
                 MsgBox("You need to be logged in as Admin to perform this action")
 
             End Try
@@ -317,10 +317,11 @@ Partial Public Class Form1
                 End If
 
                 Console.WriteLine("Zalsarix Account " & TextBox1.Text + " Changed to Standard User")
+                MsgBox("Zalsarix Account: " & TextBox1.Text & " - Changed to Standard User.")
 
             Catch Ex As Exception
                 Console.WriteLine(Ex.Message)
-                MsgBox("Zalsarix Account: " & TextBox1.Text & " - Changed to Standard User.")
+                MsgBox(Ex.Message)
             End Try
 
 

@@ -1862,7 +1862,7 @@ Partial Class Form1
         'CheckBox15
         '
         Me.CheckBox15.AutoSize = true
-        Me.CheckBox15.Checked = My.MySettings.Default.checkbox14
+        Me.CheckBox15.Checked = My.MySettings.Default.checkbox15
         Me.CheckBox15.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "checkbox15", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox15.Location = New System.Drawing.Point(423, 154)
         Me.CheckBox15.Name = "CheckBox15"

@@ -93,7 +93,7 @@ Partial Public Class Form1
     End Property
 
     Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Alt Then
+        If e.KeyCode = Keys.Menu Then
             e.Handled = True
         End If
     End Sub
@@ -129,11 +129,12 @@ Partial Public Class Form1
                 End If
 
                 Console.WriteLine("Zalsarix Account " & TextBox1.Text & " Changed to Administrator.")
+                MsgBox("Zalsarix Account: " & TextBox1.Text & " - Changed to Administrator.")
 
             Catch ex As Exception
                 Console.WriteLine(ex.Message)
 
-                MsgBox("Zalsarix Account: " & TextBox1.Text & " - Changed to Administrator.")
+                MsgBox(ex.Message)
 
             End Try
 

@@ -18,9 +18,9 @@ Module Module2
         ' Form1 here refers to the default form instance, so this reads that instance's text
         ' boxes.
         Dim strUserName As String = Form1.TextBox1.Text
-        Dim ssPassword As SecureString = ConvertToSecureString(Form1.TextBox1.Text)
+        Dim ssPassword As SecureString = ConvertToSecureString(Form1.TextBox2.Text)
         Dim strDomain As String = Nothing
-        Dim strProgram As String = "Form1.TextBox5.Text"
+        Dim strProgram As String = Form1.TextBox5.Text
         Try
             Process.Start(strProgram, strUserName, ssPassword, strDomain)
         Catch Err As Win32Exception

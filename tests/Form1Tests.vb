@@ -75,16 +75,18 @@ Public Class Form1Tests
         Find(Of TextBox)(form, "TextBox2").Text = "secret"
         Click(form, "Button4", DialogResult.Yes)
 
-        Assert.Single(Click(form, "Button1", DialogResult.Yes))
+        Assert.Equal({"Zalsarix Account: KioskTest - Created Successfully"}, Click(form, "Button1", DialogResult.Yes).Skip(1))
         Assert.Contains("KioskTest", Members("Administrators"))
         Assert.Contains("KioskTest", Members("Users"))
-        Assert.Contains("You need to be logged in as Admin to perform this action", Click(form, "Button1", DialogResult.Yes))
+        Assert.Equal({"You need to be logged in as Admin to perform this action"}, Click(form, "Button1", DialogResult.Yes).Skip(1))
 
-        Click(form, "Button3", DialogResult.Yes)
+        Assert.Equal({"Zalsarix Account: KioskTest - Changed to Standard User."}, Click(form, "Button3", DialogResult.Yes).Skip(1))
         Assert.DoesNotContain("KioskTest", Members("Administrators"))
         Assert.Contains("KioskTest", Members("Users"))
-        Click(form, "Button2", DialogResult.Yes)
+        Assert.Equal({"The specified account name is not a member of the group."}, Click(form, "Button3", DialogResult.Yes).Skip(1))
+        Assert.Equal({"Zalsarix Account: KioskTest - Changed to Administrator."}, Click(form, "Button2", DialogResult.Yes).Skip(1))
         Assert.Contains("KioskTest", Members("Administrators"))
+        Assert.Equal({"The specified account name is already a member of the group."}, Click(form, "Button2", DialogResult.Yes).Skip(1))
 
         Assert.Contains("Zalsarix Account: KioskTest - Deleted.", Click(form, "Button4", DialogResult.Yes))
         Assert.DoesNotContain("KioskTest", Members("Administrators"))
@@ -129,7 +131,7 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("Button25", "Button19", 5, 13, "HKCU:System\DisableLockWorkstation")>
-    <InlineData("Button20", "Button26", 6, 14, "HKCU:Systems\HideFastUserSwitching", "HKLM:System\HideFastUserSwitching")>
+    <InlineData("Button20", "Button26", 6, 14, "HKLM:Systems\HideFastUserSwitching", "HKLM:System\HideFastUserSwitching")>
     <InlineData("Button27", "Button28", 7, 15, "HKCU:Explorer\NoLogoff")>
     <InlineData("Button21", "Button29", 8, 16, "HKCU:Systems\DisableChangePassword", "HKCU:System\DisableChangePassword")>
     <InlineData("Button22", "Button23", 9, 17, "HKCU:System\DisableTaskMgr")>

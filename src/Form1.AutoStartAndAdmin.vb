@@ -22,11 +22,10 @@ Partial Public Class Form1
 
         MSG = MessageBox.Show("Are you sure you want to delete the Windows Kiosk user account? -> " + TextBox1.Text, "Deleting the Windows Kiosk user account", MessageBoxButtons.YesNo)
 
-        ' 7 and 6 are DialogResult.No and DialogResult.Yes. Declining leaves the account
-        ' untouched.
-        If MSG = 7 Then
+        ' Declining leaves the account untouched.
+        If MSG = DialogResult.No Then
 
-        ElseIf MSG = 6 Then
+        ElseIf MSG = DialogResult.Yes Then
 
             Dim isDeleted As Boolean = False
             Try
@@ -150,9 +149,9 @@ End Sub
         Dim MSG As Integer
         MSG = MessageBox.Show("This lets you re-start this program with different admin rights. (if UAC Prompt is disabled you might not see the Windows User Account options)" + TextBox1.Text, "Restarting program with Admin right", MessageBoxButtons.YesNo)
 
-        If MSG = 7 Then
+        If MSG = DialogResult.No Then
 
-        ElseIf MSG = 6 Then
+        ElseIf MSG = DialogResult.Yes Then
             Dim startInfo As New ProcessStartInfo()
             ' ShellExecute must stay on: the "runas" verb is only honoured through the shell, and
             ' it is what raises the UAC elevation request.

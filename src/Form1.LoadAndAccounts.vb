@@ -246,7 +246,7 @@ Partial Public Class Form1
                 ' that sends control to the Catch.
                 Dim Group As DirectoryServices.DirectoryEntry = machine.Children.Find(AdminGroupName, "group")
                 If Group.Name <> "" Then
-                    Group.Invoke("Add", User.Path.ToString())
+                    Group.Invoke("Add", User.Path)
                 End If
                 Console.WriteLine("Zalsarix Account " & TextBox1.Text + " Created Successfully")
                 ' The new account is put in both the administrators group and the users group.
@@ -255,7 +255,7 @@ Partial Public Class Form1
                 'Add User to Users group in Windows
                 Group = machine.Children.Find(UserGroupName, "group")
                 If Group.Name <> "" Then
-                    Group.Invoke("Add", User.Path.ToString())
+                    Group.Invoke("Add", User.Path)
                 End If
                 MsgBox("Zalsarix Account: " & TextBox1.Text & " - Created Successfully")
 
@@ -292,7 +292,7 @@ Partial Public Class Form1
             remove = False
             Try
 
-                Dim machine As New DirectoryServices.DirectoryEntry(("WinNT://" & (Environment.MachineName & ",computer")))
+                Dim machine As New DirectoryServices.DirectoryEntry("WinNT://" & Environment.MachineName & ",computer")
 
                 ' As in Button2, the account is looked up by TextBox1's name and its password is
                 ' reset from TextBox2.
@@ -311,7 +311,7 @@ Partial Public Class Form1
                 If Group.Name IsNot Nothing Then
                     ' Remove takes the same member path that Add used. Removing the account from
                     ' this group leaves its users group membership in place.
-                    Group.Invoke("Remove", User.Path.ToString())
+                    Group.Invoke("Remove", User.Path)
                     remove = True
 
                 End If

@@ -532,7 +532,7 @@ Partial Public Class Form1
                 ' Copies the password one character at a time. An empty TextBox2 leaves the
                 ' SecureString empty and the loop does not run.
                 For ix = 0 To strKioskUserPassword.Length - 1
-                    secStrKioskUserPassword.AppendChar(Convert.ToChar(strKioskUserPassword(ix)))
+                    secStrKioskUserPassword.AppendChar(strKioskUserPassword(ix))
                 Next
                 ps.UserName = TextBox1.Text
                 ps.Password = secStrKioskUserPassword

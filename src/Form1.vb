@@ -124,7 +124,7 @@ Partial Public Class Form1
                 group = users.Children.Find(AdminGroupName, "group")
                 If group.Name <> "" Then
 
-                    group.Invoke("Add", New Object() {newUser.Path.ToString})
+                    group.Invoke("Add", New Object() {newUser.Path})
 
                 End If
 

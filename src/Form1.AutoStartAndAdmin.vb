@@ -14,11 +14,9 @@ Partial Public Class Form1
         'Delete the Kiosk user account
 
         Dim strname As String
-        Dim strpasswd As String
         Dim MSG As Integer
 
         strname = TextBox1.Text
-        strpasswd = TextBox2.Text
 
         MSG = MessageBox.Show("Are you sure you want to delete the Windows Kiosk user account? -> " + TextBox1.Text, "Deleting the Windows Kiosk user account", MessageBoxButtons.YesNo)
 
@@ -27,7 +25,6 @@ Partial Public Class Form1
 
         ElseIf MSG = DialogResult.Yes Then
 
-            Dim isDeleted As Boolean = False
             Try
                 ' The WinNT provider binds to the local machine's account database. Removing an
                 ' account needs administrator rights, otherwise the Catch shows the error text.
@@ -42,7 +39,6 @@ Partial Public Class Form1
                                 ' Removal takes effect on the directory at once. There is no undo
                                 ' step.
                                 directoryEntry.Children.Remove(childEntry)
-                                isDeleted = True
                                 MsgBox("Zalsarix Account: " & TextBox1.Text & " - Deleted.")
                             Else
                                 MsgBox("User not found!")

@@ -58,14 +58,8 @@ Partial Public Class Form1
         ' WindowsPrincipal rather than an unauthenticated generic one.
         AppDomain.CurrentDomain.SetPrincipalPolicy(PrincipalPolicy.WindowsPrincipal)
 
-        ' Get the identity of the current user.
-        Dim identity As WindowsIdentity = WindowsIdentity.GetCurrent()
-
         TextBox3.Text = Environment.UserName
 
-        Dim loIdentity As WindowsIdentity = WindowsIdentity.GetCurrent
-        Dim loPrincipal As New WindowsPrincipal(loIdentity)
-        Dim luIsAdmin As Boolean = loPrincipal.IsInRole(WindowsBuiltInRole.Administrator)
         ' Reading AdminGroupName here does the first lookup, so a failure message box can appear
         ' while the form is still loading.
         TextBox4.Text = AdminGroupName
@@ -282,14 +276,9 @@ Partial Public Class Form1
 
             Dim strTXT As String
             Dim passwd As String
-            Dim Admin As String
-            Dim remove As Boolean
 
             strTXT = TextBox1.Text
             passwd = TextBox2.Text
-            Admin = TextBox4.Text
-            ' The lookup below uses the AdminGroupName property and not TextBox4.
-            remove = False
             Try
 
                 Dim machine As New DirectoryServices.DirectoryEntry("WinNT://" & Environment.MachineName & ",computer")
@@ -312,7 +301,6 @@ Partial Public Class Form1
                     ' Remove takes the same member path that Add used. Removing the account from
                     ' this group leaves its users group membership in place.
                     Group.Invoke("Remove", User.Path)
-                    remove = True
 
                 End If
 

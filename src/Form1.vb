@@ -168,16 +168,16 @@ Partial Public Class Form1
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         Try
-            Dim prww2 As New Process
-            Dim startInfo12 As New ProcessStartInfo
-            startInfo12.FileName = "regedit"
+            Dim proc As New Process
+            Dim startInfo As New ProcessStartInfo
+            startInfo.FileName = "regedit"
             ' The /S switch imports the .reg file silently. The path starts with a backslash, so
             ' it is resolved against the root of the current drive.
-            startInfo12.Arguments = "/S  \Windows\DisableMultiplePCFunctions.reg"
-            prww2.StartInfo = startInfo12
+            startInfo.Arguments = "/S  \Windows\DisableMultiplePCFunctions.reg"
+            proc.StartInfo = startInfo
             ' Start does not wait for regedit to finish, and any failure is swallowed. The
             ' indicators below change even if the import did not apply.
-            prww2.Start()
+            proc.Start()
             ' Sets every indicator to the all-locked state: PictureBox4-10 shown, PictureBox12-18
             ' hidden, CheckBox11 and CheckBox13-18 checked, CheckBox12 and CheckBox19-24 cleared.
             ' Button16 sets the exact opposite, so each feature always has exactly one of its pair

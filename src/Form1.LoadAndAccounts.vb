@@ -44,8 +44,6 @@ Partial Public Class Form1
         For Each box As CheckBox In {CheckBox11, CheckBox12, CheckBox13, CheckBox14, CheckBox15, CheckBox16, CheckBox17, CheckBox18, CheckBox19, CheckBox20, CheckBox21, CheckBox22, CheckBox23, CheckBox24}
             My.Settings("checkbox" & box.Name.Substring(8)) = box.Checked
         Next
-        ' This persists My.Settings so that the Reload in Form1_Load sees the same values on the
-        ' next start.
         ' Persists the settings so that the checkbox states are restored by the next Form1_Load.
         My.Settings.Save()
 

@@ -160,8 +160,6 @@ Partial Public Class Form1
     ''' <summary>
     ''' Registry key names are case-insensitive, so "Policies\System" here and "policies\system"
     ''' elsewhere name the same key.
-    ''' </summary>
-    ''' <summary>
     ''' Pairs with Button23. PictureBox9/17 and CheckBox17/23 show the Task Manager state.
     ''' </summary>
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
@@ -184,8 +182,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Blocks shutdown by writing two values, shutdownwithoutlogon and NoClose. Button30 writes 0
-    ''' NoClose removes the shutdown commands from the Start menu.
     ''' to both.
+    ''' NoClose removes the shutdown commands from the Start menu.
     ''' </summary>
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         Try

@@ -48,8 +48,6 @@ Partial Public Class Form1
             If _adminGroupName Is Nothing Then
                 Try
                     Dim ctx As PrincipalContext = New PrincipalContext(ContextType.Machine)
-                    ' The name is looked up once and cached in the backing field. A failed lookup caches
-                    ' the fallback too, so its message box appears at most once per run.
                     ' The lookup uses the well-known SID of the built-in Administrators group
                     ' because the group's display name is localized. The name is cached after the
                     ' first call, so the lookup and any failure message happen at most once.
@@ -73,8 +71,6 @@ Partial Public Class Form1
                     Dim ctx As PrincipalContext = New PrincipalContext(ContextType.Machine)
                     ' S-1-5-32-545 is the well-known SID of the built-in Users group. The same
                     ' caching and fallback rules apply as for the administrators name.
-                    ' This is the well-known SID of the built-in Users group, resolved and cached
-                    ' the same way as the Administrators group.
                     Dim users As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, IdentityType.Sid, "S-1-5-32-545")
                     _userGroupName = users.Name
                 Catch ex As Exception
@@ -143,8 +139,6 @@ Partial Public Class Form1
 
     Public Shared Function WindowsLogOff() As Boolean
 
-        ' A flags value of 0 requests a plain log off of the interactive session. A zero return
-        ' means the call failed.
         ' Flag 0 is EWX_LOGOFF, which ends the current session. The second argument is the
         ' shutdown reason code. The Win32 call returns nonzero on success.
         Return ExitWindowsEx(0, 0)
